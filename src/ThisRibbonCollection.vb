@@ -1,0 +1,21 @@
+<System.CodeDom.Compiler.GeneratedCode("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0"), _
+ System.Diagnostics.DebuggerNonUserCode()> _
+Friend NotInheritable Class ThisRibbonCollection
+    Inherits Microsoft.Office.Tools.Ribbon.RibbonCollectionBase
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Friend ReadOnly Property Ribbon1() As Ribbon1
+        Get
+            ' Fetches the Ribbon1 instance through the base collection instead of constructing one
+            ' here.
+            Return Me.GetRibbon(Of Ribbon1)()
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The factory is only forwarded to the base class.
+    ''' </summary>
+    Friend Sub New(ByVal factory As Microsoft.Office.Tools.Ribbon.RibbonFactory)
+        MyBase.New(factory)
+    End Sub
+End Class
