@@ -10,9 +10,6 @@ Public Class Ribbon1
 
     End Sub
 
-    ''' <summary>
-    ''' Handles binds each handler to its WithEvents button field.
-    ''' </summary>
     Private Sub Button1_Click(sender As System.Object, e As Microsoft.Office.Tools.Ribbon.RibbonControlEventArgs) Handles Button1.Click
         MsgBox("你点击了按钮1")
     End Sub

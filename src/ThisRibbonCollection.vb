@@ -6,15 +6,10 @@ Friend NotInheritable Class ThisRibbonCollection
     <System.Diagnostics.DebuggerNonUserCode()> _
     Friend ReadOnly Property Ribbon1() As Ribbon1
         Get
-            ' Fetches the Ribbon1 instance through the base collection instead of constructing one
-            ' here.
             Return Me.GetRibbon(Of Ribbon1)()
         End Get
     End Property
 
-    ''' <summary>
-    ''' The factory is only forwarded to the base class.
-    ''' </summary>
     Friend Sub New(ByVal factory As Microsoft.Office.Tools.Ribbon.RibbonFactory)
         MyBase.New(factory)
     End Sub
